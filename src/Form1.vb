@@ -9,7 +9,7 @@ Public Class Form1
         Me.ProfileTableAdapter.Fill(Me.StudentDataSet.Profile)
         ' Opened once here and shared by every button handler, so each handler assumes it is
         ' already open.
-        objCon = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Data Source=C:\Documents and Settings\appuser\Desktop\ทดลอง VB\Student.mdb")
+        objCon = New OleDbConnection(My.Settings.StudentConnectionString)
         objCon.Open()
     End Sub
 

@@ -574,3 +574,56 @@ Public Class StudentDataSet
         End Property
     End Class
 End Class
+
+Namespace StudentDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class ProfileTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As StudentDataSet.ProfileDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim connection As Global.System.Data.OleDb.OleDbConnection = New Global.System.Data.OleDb.OleDbConnection(Global.WindowsApplication1.My.MySettings.Default.StudentConnectionString)
+            Dim command As Global.System.Data.OleDb.OleDbCommand = New Global.System.Data.OleDb.OleDbCommand("SELECT ID, FirstName, LastName, Sex FROM Profile", connection)
+            connection.Open
+            Try 
+                Dim reader As Global.System.Data.OleDb.OleDbDataReader = command.ExecuteReader
+                Dim returnValue As Integer = 0
+                Do While reader.Read
+                    dataTable.LoadDataRow(New Object() {reader("ID"), reader("FirstName"), reader("LastName"), reader("Sex")}, true)
+                    returnValue = (returnValue + 1)
+                Loop
+                Return returnValue
+            Finally
+                connection.Close
+            End Try
+        End Function
+    End Class
+End Namespace
