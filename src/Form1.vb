@@ -14,7 +14,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim intID As Byte
+        Dim intID As Integer
         ' Cleared first so that repeated clicks replace the listing instead of appending to it.
         Label1.Text = ""
         Label2.Text = ""
@@ -23,8 +23,7 @@ Public Class Form1
         Label5.Text = ""
         objCmd = New OleDbCommand("SELECT * FROM Profile", objCon)
         Dim objDR As OleDbDataReader = objCmd.ExecuteReader
-        ' Running row number starting at 0, shown beside each row; it is not the stored ID. As a
-        ' Byte it holds 0 to 255.
+        ' Running row number starting at 0, shown beside each row; it is not the stored ID.
         intID = 0
         ' Each row adds one line to each of the five labels, so lines at the same height belong to
         ' the same record.
@@ -37,6 +36,7 @@ Public Class Form1
                 Label5.Text &= objDR("Sex") & vbCrLf
             intID = intID + 1
         Loop
+        objDR.Close()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

@@ -9,6 +9,8 @@ Namespace Global.System.Data.OleDb
 
     Public Class OleDbConnection
         Friend ReadOnly Connection As SqliteConnection
+        ' As with OleDb, a connection serves one open reader at a time; no command runs until it is closed.
+        Friend OpenReader As OleDbDataReader
 
         Public Sub New(ByVal connectionString As String)
             Dim builder As New Common.DbConnectionStringBuilder With {.ConnectionString = connectionString}
@@ -28,20 +30,31 @@ Namespace Global.System.Data.OleDb
 
     Public Class OleDbCommand
         Private ReadOnly Command As SqliteCommand
+        Private ReadOnly Connection As OleDbConnection
         Public ReadOnly Parameters As OleDbParameterCollection
 
         Public Sub New(ByVal cmdText As String, ByVal connection As OleDbConnection)
             Command = New SqliteCommand(cmdText, connection.Connection)
+            Me.Connection = connection
             Parameters = New OleDbParameterCollection(Command.Parameters)
         End Sub
 
         Public Function ExecuteReader() As OleDbDataReader
-            Return New OleDbDataReader(Command.ExecuteReader())
+            CheckNoOpenReader()
+            Connection.OpenReader = New OleDbDataReader(Command.ExecuteReader(), Connection)
+            Return Connection.OpenReader
         End Function
 
         Public Function ExecuteNonQuery() As Integer
+            CheckNoOpenReader()
             Return Command.ExecuteNonQuery()
         End Function
+
+        Private Sub CheckNoOpenReader()
+            If Connection.OpenReader IsNot Nothing Then
+                Throw New InvalidOperationException("There is already an open DataReader associated with this Connection which must be closed first.")
+            End If
+        End Sub
     End Class
 
     Public Class OleDbParameterCollection
@@ -59,14 +72,21 @@ Namespace Global.System.Data.OleDb
 
     Public Class OleDbDataReader
         Private ReadOnly Reader As SqliteDataReader
+        Private ReadOnly Connection As OleDbConnection
 
-        Friend Sub New(ByVal reader As SqliteDataReader)
+        Friend Sub New(ByVal reader As SqliteDataReader, ByVal connection As OleDbConnection)
             Me.Reader = reader
+            Me.Connection = connection
         End Sub
 
         Public Function Read() As Boolean
             Return Reader.Read()
         End Function
+
+        Public Sub Close()
+            Reader.Close()
+            Connection.OpenReader = Nothing
+        End Sub
 
         Default Public ReadOnly Property Item(ByVal name As String) As Object
             Get

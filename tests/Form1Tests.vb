@@ -65,6 +65,17 @@ Public Class Form1Tests
         Assert.Equal("สมชาย" & vbCrLf & "สมหญิง" & vbCrLf, Form.Label3.Text)
         Assert.Equal("ใจดี" & vbCrLf & "รักเรียน" & vbCrLf, Form.Label4.Text)
         Assert.Equal("ชาย" & vbCrLf & "หญิง" & vbCrLf, Form.Label5.Text)
+
+        ' Rows are numbered past 255 too.
+        Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(CStr(AppDomain.CurrentDomain.GetData("DataDirectory")), "Student.mdb"))
+            connection.Open()
+            Using command As New Mono.Data.Sqlite.SqliteCommand("WITH RECURSIVE n(i) AS (SELECT 5000 UNION ALL SELECT i + 1 FROM n WHERE i < 5299) INSERT INTO Profile SELECT i, 'ก', 'ข', 'ค' FROM n", connection)
+                command.ExecuteNonQuery()
+            End Using
+        End Using
+        Click(Form.Button1)
+        Assert.EndsWith(vbCrLf & "300" & vbCrLf & "301" & vbCrLf, Form.Label1.Text)
+        Assert.EndsWith(vbCrLf & "5299" & vbCrLf, Form.Label2.Text)
     End Sub
 
     <Fact>
