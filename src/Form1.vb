@@ -14,7 +14,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim intID As Integer
+        Dim intRow As Integer
         ' Cleared first so that repeated clicks replace the listing instead of appending to it.
         Label1.Text = ""
         Label2.Text = ""
@@ -24,17 +24,17 @@ Public Class Form1
         objCmd = New OleDbCommand("SELECT * FROM Profile", objCon)
         Dim objDR As OleDbDataReader = objCmd.ExecuteReader
         ' Running row number starting at 0, shown beside each row; it is not the stored ID.
-        intID = 0
+        intRow = 0
         ' Each row adds one line to each of the five labels, so lines at the same height belong to
         ' the same record.
         Do While objDR.Read = True
 
-                Label1.Text &= intID & vbCrLf
+                Label1.Text &= intRow & vbCrLf
             Label2.Text &= objDR("ID") & vbCrLf
                 Label3.Text &= objDR("FirstName") & vbCrLf
                 Label4.Text &= objDR("LastName") & vbCrLf
                 Label5.Text &= objDR("Sex") & vbCrLf
-            intID = intID + 1
+            intRow = intRow + 1
         Loop
         objDR.Close()
     End Sub
